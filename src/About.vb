@@ -80,7 +80,7 @@ Public Class About
             ShellExecuteA(Handle, "open", "https://www.sydaria.example/software/l32omnirigbridge/", "", "", 1)
 
         Catch ex As Exception
-            HandleError("Error- About.Label3_Click", ex)
+            HandleError("Error- About.Label6_Click", ex)
 
         End Try
     End Sub

@@ -1,3 +1,4 @@
+Imports System.IO
 Imports System.Reflection
 
 Public Class AboutTests
@@ -42,5 +43,23 @@ Public Class AboutTests
         form.Show()
         form.Button1.PerformClick()
         Assert.True(form.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub LinksOpenTheProgramsPage()
+        Dim log = Path.GetTempFileName()
+        Environment.SetEnvironmentVariable("SHELL32_LOG", log)
+        Try
+            Using form As New About()
+                form.Show()
+                Raise(form.Label6, "OnClick", EventArgs.Empty)
+                Raise(form.Label3, "OnClick", EventArgs.Empty)
+            End Using
+            Assert.Equal({"open https://www.sydaria.example/software/l32omnirigbridge/",
+                          "open https://www.sydaria.example/software/l32omnirigbridge/ "}, File.ReadAllLines(log))
+        Finally
+            Environment.SetEnvironmentVariable("SHELL32_LOG", Nothing)
+            File.Delete(log)
+        End Try
     End Sub
 End Class
