@@ -53,6 +53,7 @@ Public Class About
 
     Private Sub Label5_Click(sender As Object, e As EventArgs) Handles Label5.Click
         Try
+            ShellExecuteA(Handle, "open", "https://www.sydaria.example/software/l32omnirigbridge/", "", "", 1)
 
         Catch ex As Exception
             HandleError("Error- About.Label5_Click", ex)

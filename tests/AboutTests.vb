@@ -54,9 +54,11 @@ Public Class AboutTests
                 form.Show()
                 Raise(form.Label6, "OnClick", EventArgs.Empty)
                 Raise(form.Label3, "OnClick", EventArgs.Empty)
+                Raise(form.Label5, "OnClick", EventArgs.Empty)
             End Using
             Assert.Equal({"open https://www.sydaria.example/software/l32omnirigbridge/",
-                          "open https://www.sydaria.example/software/l32omnirigbridge/ "}, File.ReadAllLines(log))
+                          "open https://www.sydaria.example/software/l32omnirigbridge/ ",
+                          "open https://www.sydaria.example/software/l32omnirigbridge/"}, File.ReadAllLines(log))
         Finally
             Environment.SetEnvironmentVariable("SHELL32_LOG", Nothing)
             File.Delete(log)
